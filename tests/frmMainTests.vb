@@ -1,6 +1,6 @@
 Public Class frmMainTests
 
-    ' Shows frmMain with only the given phrases in its list and clicks "Vale!" once.
+    ' Shows frmMain with only the given phrase in its list and clicks "Vale!" once.
     Private Function Practica(ByVal frase As String) As frmMain
         Dim f As New frmMain
         f.Show()
