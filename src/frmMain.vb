@@ -52,10 +52,10 @@ Public Class frmMain
             l = Mid(cadena, i, 1)
             ' Each CR ends an entry and LF is skipped, so CRLF and CR-only files both split into
             ' lines. Blank lines add empty entries.
-            If l = Chr(13) Then
+            If l = vbCr Then
                 lstLista.Items.Add(entrada)
                 entrada = ""
-            ElseIf l <> Chr(10) Then
+            ElseIf l <> vbLf Then
                 entrada = entrada & l
             End If
         Next
