@@ -67,7 +67,7 @@ Public Class frmMain
     Sub buscafrase()
         Randomize()
         Dim i As Integer
-        i = CInt(Int(Rnd() * lstLista.Items.Count))
+        i = Int(Rnd() * lstLista.Items.Count)
         frase = lstLista.Items(i)
     End Sub
 
